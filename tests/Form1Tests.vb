@@ -41,7 +41,8 @@ Public Class Form1Tests
         Dim firstBracketed = found.FindIndex(Function(f) f.Contains("("))
         Assert.True(firstBracketed > 0)
         Assert.True(found.FindLastIndex(Function(f) Not f.Contains("(")) < firstBracketed)
-        Assert.Equal(found.Count, found.Distinct().Count())
+        Dim repeated = Search("1124", "10")
+        Assert.Equal(repeated.Count, repeated.Distinct().Count())
 
         Assert.Equal({"不可能でした・・・((+_+))"}, Search("1111", "100"))
     End Sub
