@@ -268,15 +268,15 @@ Public Class Form1
                                                         AT1 = Enzan(Atai(1), Atai(2), sy1)
                                                         AT2 = Enzan(Atai(3), Atai(4), sy3)
                                                         If sy2 = Enzanshi.Minus Then
-                                                            If AT2 < 0 Then
-                                                                ' sy2 is the loop variable, so it is set back to
-                                                                ' Minus straight away. Leaving it changed would
-                                                                ' disturb the loop and pass the wrong operator to
-                                                                ' EnzanKekka.
-                                                                sy2 = Enzanshi.Plus
-                                                                Total = Enzan(AT1, AT2, sy2)
-                                                                sy2 = Enzanshi.Minus
-                                                            End If
+                                                            ' a op1 b - c op3 d is AT1 + ((-c) op3 d) for every op3.
+                                                            AT2 = Enzan(-Atai(3), Atai(4), sy3)
+                                                            ' sy2 is the loop variable, so it is set back to
+                                                            ' Minus straight away. Leaving it changed would
+                                                            ' disturb the loop and pass the wrong operator to
+                                                            ' EnzanKekka.
+                                                            sy2 = Enzanshi.Plus
+                                                            Total = Enzan(AT1, AT2, sy2)
+                                                            sy2 = Enzanshi.Minus
                                                         Else
                                                             ' With Times or Par in the middle and sy1 also
                                                             ' binding tightly, the work goes left to right.
@@ -362,9 +362,8 @@ Public Class Form1
                                                 End Select
 
 
-                                                ' Results are Double, so division by zero gives
-                                                ' Infinity or NaN rather than an error, and neither
-                                                ' ever equals the target. CUShort throws if the
+                                                ' Enzan gives NaN for a division by zero, and NaN
+                                                ' never equals the target. CUShort throws if the
                                                 ' target text is not a number from 0 to 65535.
                                                 If Total = CUShort(TextBox5.Text) Then
                                                     EnzanKekka(Ptn, Atai, sy1, sy2, sy3)
@@ -402,7 +401,7 @@ Public Class Form1
             Case Enzanshi.Times '掛け算
                 Enzan = Atai1 * Atai2
             Case Enzanshi.Par '割り算
-                Enzan = Atai1 / Atai2
+                Enzan = If(Atai2 = 0, Double.NaN, Atai1 / Atai2)
         End Select
 
     End Function

@@ -48,6 +48,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Search_ListsOnlyFormulasThatEqualTheTarget()
+        Dim calc As New Data.DataTable
+        For Each formula In Search("1229", "10")
+            Assert.InRange(CDbl(calc.Compute(formula, "")), 9.999999, 10.000001)
+        Next
+        Assert.Contains("1+9-0-0", Search("0019", "10"))
+        Assert.DoesNotContain(Search("2201", "0"), Function(f) f.Contains("/0"))
+    End Sub
+
+    <Fact>
     Public Sub SearchAndOutput_EnabledOnlyWhenAllFourBoxesHoldADigit()
         EnterDigits("123")
         Assert.False(Ctl("Button1").Enabled Or Ctl("Button3").Enabled)
