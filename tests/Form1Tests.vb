@@ -5,7 +5,6 @@ Public Class Form1Tests
 
     Public Sub New()
         form.Show()
-        form.Activate()
         Application.DoEvents()
     End Sub
 
