@@ -1,7 +1,7 @@
 Public Class Form1
 
     'ボタン等の制御
-    Dim bl, a1 As Boolean
+    Dim firstMatchKept, clearing As Boolean
     Dim a2 As Integer
 
     ''' <summary>
@@ -118,9 +118,9 @@ Public Class Form1
     '検索ボタンの有効無効判断
     Sub bt1enab()
 
-        ' a1 is raised while Button2 clears the boxes. Each clear fires TextChanged, and without
+        ' clearing is raised while Button2 clears the boxes. Each clear fires TextChanged, and without
         ' this exit the buttons and focus would be reset partway through.
-        If a1 = True Then Exit Sub
+        If clearing = True Then Exit Sub
 
         If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" Then
 
@@ -138,8 +138,8 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' a1 must be set before the boxes are cleared and reset only after the last one.
-        a1 = True
+        ' clearing must be set before the boxes are cleared and reset only after the last one.
+        clearing = True
         TextBox1.Text = ""
         TextBox2.Text = ""
         TextBox3.Text = ""
@@ -149,7 +149,7 @@ Public Class Form1
         listAnswer.Items.Clear()
         Button1.Enabled = False
         Button3.Enabled = False
-        a1 = False
+        clearing = False
 
     End Sub
 
@@ -480,7 +480,7 @@ Public Class Form1
     Private Sub kensaku()
 
         For Pvi As Integer = 0 To ListBox1.Items.Count - 1
-            bl = False
+            firstMatchKept = False
             Call sLBSearch(ListBox1, ListBox1.Items(Pvi), 1)
             ' The For limit was fixed before any duplicates were removed. This exit stops
             ' Items(Pvi) from running past the shortened list.
@@ -507,9 +507,9 @@ Public Class Form1
             Exit Sub
         Else
             With LBox
-                ' The first exact match is kept by setting bl, and each later match is removed.
+                ' firstMatchKept is set by the first exact match, and each later match is removed.
                 ' The next item then moves into holdPos, so the search goes on from holdPos-1.
-                If bl = True Then ' 探索を始める
+                If firstMatchKept = True Then ' 探索を始める
                     .Items.RemoveAt(holdPos)
                     If holdPos <= .Items.Count - 1 Then  ' 次を探す
                         sLBSearch(LBox, SearchStr, Exact, holdPos - 1)
@@ -517,7 +517,7 @@ Public Class Form1
                         Exit Sub
                     End If
                 Else
-                    bl = True
+                    firstMatchKept = True
                     If holdPos < .Items.Count - 1 Then  ' 次を探す
                         sLBSearch(LBox, SearchStr, Exact, holdPos)
 
