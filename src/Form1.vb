@@ -2,7 +2,6 @@ Public Class Form1
 
     'ボタン等の制御
     Dim firstMatchKept, clearing As Boolean
-    Dim a2 As Integer
 
     ''' <summary>
     ''' Values are ordered by binding strength, Plus=1 up to Par=4. keisan compares them with &gt;=
