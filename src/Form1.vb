@@ -36,7 +36,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Label19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label103.Click
+    Private Sub Label103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label103.Click
 
     End Sub
 
